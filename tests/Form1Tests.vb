@@ -39,7 +39,7 @@ Public Class Form1Tests
         Dim tmrClose As New Timer With {.Interval = 200}
         AddHandler tmrClose.Tick, Sub()
                                       tmrClose.Stop()
-                                      frmOpen = Application.OpenForms(0)
+                                      frmOpen = Application.OpenForms(Application.OpenForms.Count - 1)
                                       frmOpen.Close()
                                   End Sub
         tmrClose.Start()
