@@ -78,10 +78,10 @@ Public Class Form1
             Try
                 'Get the rainfall amounts
                 dblRainfall(intIndex) = CDbl(InputBox("Enter the rainfall amount", _
-                "Rainfall for " & strMonths(intIndex).ToString))
+                "Rainfall for " & strMonths(intIndex)))
 
                 'Display the rainfall amounts
-                lstMonthlyRainfall.Items.Add("Rainfall for " & strMonths(intIndex).ToString & " " & dblRainfall(intIndex).ToString)
+                lstMonthlyRainfall.Items.Add("Rainfall for " & strMonths(intIndex) & " " & dblRainfall(intIndex).ToString)
 
                 intIndex = intIndex + 1
             Catch ex As Exception
